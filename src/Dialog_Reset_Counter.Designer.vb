@@ -1,0 +1,116 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Dialog_Reset_Counter
+  Inherits System.Windows.Forms.Form
+
+  'Form overrides dispose to clean up the component list.
+  <System.Diagnostics.DebuggerNonUserCode()> _
+  Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+    Try
+      If disposing AndAlso components IsNot Nothing Then
+        components.Dispose()
+      End If
+    Finally
+      MyBase.Dispose(disposing)
+    End Try
+  End Sub
+
+  'Required by the Windows Form Designer
+  Private components As System.ComponentModel.IContainer
+
+  'NOTE: The following procedure is required by the Windows Form Designer
+  'It can be modified using the Windows Form Designer.  
+  'Do not modify it using the code editor.
+  <System.Diagnostics.DebuggerStepThrough()> _
+  Private Sub InitializeComponent()
+    Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
+    Me.OK_Button = New System.Windows.Forms.Button
+    Me.Cancel_Button = New System.Windows.Forms.Button
+    Me.CheckBox_reset_PCTR = New System.Windows.Forms.CheckBox
+    Me.CheckBox_Reset_WCTR = New System.Windows.Forms.CheckBox
+    Me.TableLayoutPanel1.SuspendLayout()
+    Me.SuspendLayout()
+    '
+    'TableLayoutPanel1
+    '
+    Me.TableLayoutPanel1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+    Me.TableLayoutPanel1.ColumnCount = 2
+    Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+    Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+    Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
+    Me.TableLayoutPanel1.Controls.Add(Me.Cancel_Button, 1, 0)
+    Me.TableLayoutPanel1.Location = New System.Drawing.Point(168, 116)
+    Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+    Me.TableLayoutPanel1.RowCount = 1
+    Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+    Me.TableLayoutPanel1.Size = New System.Drawing.Size(146, 29)
+    Me.TableLayoutPanel1.TabIndex = 0
+    '
+    'OK_Button
+    '
+    Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+    Me.OK_Button.Location = New System.Drawing.Point(3, 3)
+    Me.OK_Button.Name = "OK_Button"
+    Me.OK_Button.Size = New System.Drawing.Size(67, 23)
+    Me.OK_Button.TabIndex = 0
+    Me.OK_Button.Text = "OK"
+    '
+    'Cancel_Button
+    '
+    Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+    Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
+    Me.Cancel_Button.Location = New System.Drawing.Point(76, 3)
+    Me.Cancel_Button.Name = "Cancel_Button"
+    Me.Cancel_Button.Size = New System.Drawing.Size(67, 23)
+    Me.Cancel_Button.TabIndex = 1
+    Me.Cancel_Button.Text = "Cancel"
+    '
+    'CheckBox_reset_PCTR
+    '
+    Me.CheckBox_reset_PCTR.AutoSize = True
+    Me.CheckBox_reset_PCTR.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.CheckBox_reset_PCTR.Location = New System.Drawing.Point(36, 18)
+    Me.CheckBox_reset_PCTR.Name = "CheckBox_reset_PCTR"
+    Me.CheckBox_reset_PCTR.Size = New System.Drawing.Size(190, 20)
+    Me.CheckBox_reset_PCTR.TabIndex = 1
+    Me.CheckBox_reset_PCTR.Text = "Reset part counter (PCTR)"
+    Me.CheckBox_reset_PCTR.UseVisualStyleBackColor = True
+    '
+    'CheckBox_Reset_WCTR
+    '
+    Me.CheckBox_Reset_WCTR.AutoSize = True
+    Me.CheckBox_Reset_WCTR.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Me.CheckBox_Reset_WCTR.Location = New System.Drawing.Point(36, 60)
+    Me.CheckBox_Reset_WCTR.Name = "CheckBox_Reset_WCTR"
+    Me.CheckBox_Reset_WCTR.Size = New System.Drawing.Size(200, 20)
+    Me.CheckBox_Reset_WCTR.TabIndex = 2
+    Me.CheckBox_Reset_WCTR.Text = "Reset weld counter (WCTR)"
+    Me.CheckBox_Reset_WCTR.UseVisualStyleBackColor = True
+    '
+    'Dialog_Reset_Counter
+    '
+    Me.AcceptButton = Me.OK_Button
+    Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+    Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+    Me.CancelButton = Me.Cancel_Button
+    Me.ClientSize = New System.Drawing.Size(326, 157)
+    Me.Controls.Add(Me.CheckBox_Reset_WCTR)
+    Me.Controls.Add(Me.CheckBox_reset_PCTR)
+    Me.Controls.Add(Me.TableLayoutPanel1)
+    Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+    Me.MaximizeBox = False
+    Me.MinimizeBox = False
+    Me.Name = "Dialog_Reset_Counter"
+    Me.ShowInTaskbar = False
+    Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+    Me.Text = "Counter reset"
+    Me.TableLayoutPanel1.ResumeLayout(False)
+    Me.ResumeLayout(False)
+    Me.PerformLayout()
+
+  End Sub
+  Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+  Friend WithEvents OK_Button As System.Windows.Forms.Button
+  Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+  Friend WithEvents CheckBox_reset_PCTR As System.Windows.Forms.CheckBox
+  Friend WithEvents CheckBox_Reset_WCTR As System.Windows.Forms.CheckBox
+End Class

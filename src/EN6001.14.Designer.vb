@@ -1,0 +1,55 @@
+Partial Class EN6001
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_Part_Counter_Count_Done As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_Stepper_Count_Done As System.Windows.Forms.TextBox
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Stepper_Force0 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Stepper_Force8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ComboBox_Stepper_Control As System.Windows.Forms.ComboBox
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox_Air_Over_Oil As System.Windows.Forms.GroupBox
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Block_Delay_Time As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Squeeze_Delay_Time As System.Windows.Forms.NumericUpDown
+    Private WithEvents Label210 As System.Windows.Forms.Label
+    Private WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Air_Over_Oil_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Air_Oil_Retract_Close_Time As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Air_Oil_Retract_Open_Time As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox_PW1_Monitor As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_Current1_Monitor As System.Windows.Forms.GroupBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Current1_Pre_Limit As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox_PW2_Monitor As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_Current2_Monitor As System.Windows.Forms.GroupBox
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Current2_Pre_Limit As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label207 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Blanking As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Display_Return As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox_Status As System.Windows.Forms.TextBox
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents Button_Communication_Fail As System.Windows.Forms.Button
+    Friend WithEvents Button_Communication_In_Progress As System.Windows.Forms.Button
+End Class

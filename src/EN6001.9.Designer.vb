@@ -1,0 +1,56 @@
+Partial Class EN6001
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown_Slope_Time As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Weld2_Current As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Weld2_High As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RadioButton_Weld2_PW As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton_Weld2_CC As System.Windows.Forms.RadioButton
+    Friend WithEvents NumericUpDown_Schedule_Number As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents TabPage_IO_Map As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage_Calibration As System.Windows.Forms.TabPage
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_On_Fault As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Retract_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Weld_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Half_Cycle As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_87_Delay As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_AVC_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Schedule_Select As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Beat_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox_Line_Voltage_Monitor As System.Windows.Forms.CheckBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Contactor_Off_Delay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Heat_Offset_Limit As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Voltage_Low As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Voltage_High As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Max_Part_Count As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Coil_Sensitivity As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown_Turns_Ratio As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown_Max_Current As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class EN6001
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox_Signal_Source_2nd_Stage As System.Windows.Forms.ComboBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Interlock As System.Windows.Forms.ComboBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Back_Step As System.Windows.Forms.ComboBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_TT1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select32 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Error_RST As System.Windows.Forms.ComboBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select16 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_PCTR_RST As System.Windows.Forms.ComboBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select8 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Retraction As System.Windows.Forms.ComboBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select4 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_PS1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_FS2 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Sch_Select1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_Signal_Source_Sch_Select1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Stepper_RST As System.Windows.Forms.ComboBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Escape As System.Windows.Forms.ComboBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_WCTR_RST As System.Windows.Forms.ComboBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Signal_Source_Edit_Lock As System.Windows.Forms.ComboBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Column16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents DataGridView_Signal_Status As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ComboBox_EOS_Mode As System.Windows.Forms.ComboBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_Second_Stage As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Easy_Screen_Mode As System.Windows.Forms.ComboBox
+End Class
