@@ -46,6 +46,7 @@ Module Module_Config
     End Sub
     Public Sub Load_Config_Page(ByRef MF As EN6001)
         Dim Temp As Integer
+        Page_Loading = True
 
         Call Load_Config_ComboBox(MF.ComboBox_Weld_Mode, Config_Data(0), 0)
         Call Load_Config_ComboBox(MF.ComboBox_Retract_Mode, Config_Data(1), 1)
@@ -79,6 +80,30 @@ Module Module_Config
         Call Load_Config_NumericUpDown(MF.NumericUpDown_Blanking, Config_Data(17), 17)
 
         Call Load_Config_NumericUpDown(MF.NumericUpDown_AVC_Nominal_Voltage, Config_Data(18), 18)
+
+        Enable_Config_Fields(MF)
+
+        ' These values load whether the control is enabled or not, so they are kept for later mode
+        ' changes.
+        Call Load_Config_NumericUpDown(MF.NumericUpDown_Air_Oil_Retract_Open_Time, Config_Data(19), 19)
+
+        Call Load_Config_NumericUpDown(MF.NumericUpDown_Air_Oil_Retract_Close_Time, Config_Data(20), 20)
+
+        Call Load_Config_NumericUpDown(MF.NumericUpDown_Display_Return, Config_Data(21), 21)
+
+        Call Load_Config_ComboBox(MF.ComboBox_Easy_Screen_Mode, Config_Data(22), 22)
+
+        Call Load_Config_NumericUpDown(MF.NumericUpDown_Power_Factor, Config_Data(23), 23)
+        Page_Loading = False
+
+    End Sub
+
+    ''' <summary>
+    ''' Enables the fields that depend on other config values and sets the schedule page's labels
+    ''' for the valve setup, both on load and after each edit.
+    ''' </summary>
+    Public Sub Enable_Config_Fields(ByRef MF As EN6001)
+        Dim Temp As Integer
 
         ' This follows the stored AVC mode, not the combo box, so an out-of-range value still
         ' decides here.
@@ -128,19 +153,37 @@ Module Module_Config
             MF.Label_Squeeze.Text = "Intensify"
             MF.NumericUpDown_Block_Delay_Time.Enabled = True
         End If
+    End Sub
 
-        ' These values load whether the control is enabled or not, so they are kept for later mode
-        ' changes.
-        Call Load_Config_NumericUpDown(MF.NumericUpDown_Air_Oil_Retract_Open_Time, Config_Data(19), 19)
+    ''' <summary>
+    ''' Calibration fields are stored times Scale, so the AC line scale 1.05 is stored as 105.
+    ''' </summary>
+    Public Sub Load_Calibration_NumericUpDown(ByRef Interface_Object As Object, ByVal Input_Data As Integer, ByVal Data_Position As Integer, Optional ByVal Scale As Integer = 1)
+        If Check_Calibration_Invalid(Input_Data, Data_Position) = False Then
+            Interface_Object.Value = Input_Data / Scale
+            Interface_Object.ForeColor = Color.Black
+        Else
+            Interface_Object.Value = Cal_Max_Min((Data_Position * 2) + 1) / Scale
+            Interface_Object.ForeColor = Color.Red
+        End If
+    End Sub
 
-        Call Load_Config_NumericUpDown(MF.NumericUpDown_Air_Oil_Retract_Close_Time, Config_Data(20), 20)
+    Public Sub Save_Calibration_NumericUpDown(ByRef Interface_Object As Object, ByRef Input_Data As Integer, ByVal Data_Position As Integer, Optional ByVal Scale As Integer = 1)
+        If Check_Calibration_Invalid(Interface_Object.Value * Scale, Data_Position) = False Then
+            Input_Data = Interface_Object.Value * Scale
+            Interface_Object.ForeColor = Color.Black
+        Else
+            Interface_Object.ForeColor = Color.Red
+        End If
+    End Sub
 
-        Call Load_Config_NumericUpDown(MF.NumericUpDown_Display_Return, Config_Data(21), 21)
-
-        Call Load_Config_ComboBox(MF.ComboBox_Easy_Screen_Mode, Config_Data(22), 22)
-
-        Call Load_Config_NumericUpDown(MF.NumericUpDown_Power_Factor, Config_Data(23), 23)
-
+    Public Sub Load_Calibration_Page(ByRef MF As EN6001)
+        Page_Loading = True
+        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Coil_Sensitivity, Calibration_Data(0), 0)
+        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Max_Current, Calibration_Data(1), 1)
+        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_AC_Line_Scale, Calibration_Data(2), 2, 100)
+        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Turns_Ratio, Calibration_Data(3), 3)
+        Page_Loading = False
     End Sub
 
 End Module

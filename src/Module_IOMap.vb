@@ -28,6 +28,7 @@ Module Module_IOMap
         End If
     End Sub
     Public Sub Load_IOMap_Page(ByRef MF As EN6001)
+        Page_Loading = True
         With MF
             ' Entries 0 to 5 are inputs checked against limit set 0, and entries 6 to 9 are
             ' outputs checked against set 1.
@@ -71,6 +72,7 @@ Module Module_IOMap
         MF.ComboBox_Signal_Source_Sch_Select8.SelectedIndex = (IOMap_Data(12) \ 8) And 1
         MF.ComboBox_Signal_Source_Sch_Select16.SelectedIndex = (IOMap_Data(12) \ 16) And 1
         MF.ComboBox_Signal_Source_Sch_Select32.SelectedIndex = (IOMap_Data(12) \ 32) And 1
+        Page_Loading = False
     End Sub
 
 

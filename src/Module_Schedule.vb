@@ -110,6 +110,7 @@ Module Module_Schedule
 	
 	Public Sub Load_Schedule_Page(ByRef MF As EN6001, ByVal Schedule_Number As Short)
 		Dim Temp_Index_1 As Integer
+		Page_Loading = True
 		
 		' Each call passes the same number as the schedule column and as the limit position, so
 		' both tables share one index.
@@ -211,6 +212,7 @@ Module Module_Schedule
 			MF.Label_Squeeze.Text = "Intensify"
 			MF.NumericUpDown_Block_Delay_Time.Enabled = True
 		End If
+		Page_Loading = False
 		
 	End Sub
 End Module
