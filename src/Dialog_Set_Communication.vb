@@ -34,7 +34,7 @@ Public Class Dialog_Set_Communication
         Dim Send_Data(150) As Byte
         Dim Response(150) As Byte
         Dim Receive_Data(150) As Byte
-        Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Broadcast, 30718)
+        Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Parse(My.Settings.Discovery_Address), 30718)
         Dim ReceiveEndPoint As New IPEndPoint(IPAddress.Any, 30718)
         Send_Client.EnableBroadcast = True
         Send_Data(0) = 0                                        'Request socket
@@ -104,7 +104,7 @@ Public Class Dialog_Set_Communication
         Dim Send_Data(150) As Byte
         Dim Response(150) As Byte
         Dim Receive_Data(150) As Byte
-        Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Broadcast, 30718)
+        Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Parse(My.Settings.Discovery_Address), 30718)
         Dim ReceiveEndPoint As New IPEndPoint(IPAddress.Any, 30718)
         Send_Client.EnableBroadcast = True
         Dim Index As Integer

@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        '''<summary>The address the search for controls and the set-IP packet are sent to.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("255.255.255.255")> _
+        Public ReadOnly Property Discovery_Address() As String
+            Get
+                Return CType(Me("Discovery_Address"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 
