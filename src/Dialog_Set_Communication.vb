@@ -212,7 +212,10 @@ Public Class Dialog_Set_Communication
                     End If
                     MessageBox.Show("Please enter a valid IP address")
                 Else        'Compare 1. Desired IP address 2. Assigned IP address
-                    DataGridView_Set_Communication(e.ColumnIndex, e.RowIndex).Value = ip_address_1.ToString
+                    ' Written back only when the text differs: Mono raises CellValueChanged for an equal value too.
+                    If DataGridView_Set_Communication(e.ColumnIndex, e.RowIndex).Value <> ip_address_1.ToString Then
+                        DataGridView_Set_Communication(e.ColumnIndex, e.RowIndex).Value = ip_address_1.ToString
+                    End If
                     IPAddress.TryParse(Search_IP(e.RowIndex), ip_address_2)
                     ' Shared Equals compares the addresses by value. A row is flagged only when
                     ' the entry differs from the card's answered address.

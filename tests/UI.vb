@@ -1,4 +1,4 @@
-Imports System.Threading
+
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -16,9 +16,7 @@ Public Module UI
     Private Function Start_Program() As EN6001
         JALDERA.My.MySettings.Default("Discovery_Address") = "127.0.0.1"
         Dim Program As New Thread(Sub()
-                                      Dim Pump As New Windows.Forms.Timer With {.Interval = 20}
-                                      AddHandler Pump.Tick, AddressOf Run_Work
-                                      Pump.Start()
+                                      Start_Pump()
                                       JALDERA.My.MyApplication.Main(New String() {})
                                   End Sub) With {.IsBackground = True}
         Program.SetApartmentState(ApartmentState.STA)
@@ -27,15 +25,24 @@ Public Module UI
         Return Application.OpenForms.OfType(Of EN6001)().First()
     End Function
 
+    Private Sub Start_Pump()
+        Dim Pump As New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler Pump.Tick, AddressOf Run_Work
+        Pump.Start()
+    End Sub
+
+    ' A timer does not tick again while its Tick runs, so each step hands the queue to a new one
+    ' before it runs, and a step that shows a modal window leaves the queue running.
     Private Sub Run_Work(ByVal sender As Object, ByVal e As EventArgs)
         Dim Item As Tuple(Of Func(Of Object), Tasks.TaskCompletionSource(Of Object)) = Nothing
-        While Work.TryDequeue(Item)
-            Try
-                Item.Item2.SetResult(Item.Item1.Invoke())
-            Catch ex As Exception
-                Item.Item2.SetException(ex)
-            End Try
-        End While
+        If Not Work.TryDequeue(Item) Then Exit Sub
+        CType(sender, Windows.Forms.Timer).Dispose()
+        Start_Pump()
+        Try
+            Item.Item2.SetResult(Item.Item1.Invoke())
+        Catch ex As Exception
+            Item.Item2.SetException(ex)
+        End Try
     End Sub
 
     Public ReadOnly Property MF As EN6001
