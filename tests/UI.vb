@@ -106,7 +106,9 @@ Public Module UI
     Public Function Close_Message_Box() As String
         Dim Box As Form = Wait_Form(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm")
         Return Read(Function()
-                        Dim Text As String = String.Join(" ", All_Controls(Box).Select(Function(c) c.Text)) & " " & Box.Text
+                        ' Mono's message box draws its text itself and keeps it in this field.
+                        Dim Message = Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                        Dim Text As String = CStr(Message.GetValue(Box)) & " " & Box.Text
                         Box.Close()
                         Return Text
                     End Function)
