@@ -21,12 +21,13 @@ Public Class CommunicationTests
         Dim Opened = Open_Communication()
         Wait_Until(Function() Opened.Item2.DataGridView_Set_Communication.Rows.Count = 2 And Opened.Item2.Button_Ethernet_Search.Enabled)
         Dim Found = Rows(Opened.Item2)
-        Assert.Contains("127.0.0.1|0-20-4A-0-0-1|Stand-in control 1  ", Found)
-        Assert.Contains("127.0.0.2|0-20-4A-0-0-2|Stand-in control 2  ", Found)
         Run(Sub() Opened.Item2.OK_Button.PerformClick())
         Finish(Opened.Item1)
+        Dim Descriptions = Served.Value.Controls.Select(Function(u) System.Text.Encoding.ASCII.GetString(u.Description)).ToArray()
+        Assert.Contains("127.0.0.1|0-20-4A-0-0-1|" & Descriptions(0), Found)
+        Assert.Contains("127.0.0.2|0-20-4A-0-0-2|" & Descriptions(1), Found)
         Assert.Equal(2, Read(Function() Control_Amount))
-        Assert.Contains("Stand-in control 2  ", Read(Function() Control_Description.Take(2).ToArray()))
+        Assert.Equal(Descriptions, Read(Function() Control_Description.Take(2).ToArray()))
     End Sub
 
     <Fact>
