@@ -1,5 +1,4 @@
 Option Explicit On
-Imports System.Net
 
 ''' <summary>
 ''' The program's globals: the data tables the pages, the file and the control share, their

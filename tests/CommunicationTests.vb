@@ -1,4 +1,3 @@
-Imports System.Net.Sockets
 
 Public Class CommunicationTests
 

@@ -1,4 +1,3 @@
-Imports System.IO
 
 Public Class FileTests
     Implements IDisposable

@@ -4,9 +4,6 @@
 ' the set-IP packet for a control's MAC and moves that control, and serves the Modbus TCP frames
 ' (port 502) that JALDERA builds: a read returns what was written or what the state holds, and the
 ' commands reset errors, counters and the stepper count and set weld / no weld.
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
 
 Public Class Control_Unit
     Public Address As IPAddress

@@ -1,9 +1,6 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting, whose Chart fails under Mono
 ' (ChartAreas.Add throws NotImplementedException): only the members JALDERA uses. The chart
 ' draws each enabled series as lines inside its area's axis minimum and maximum.
-Imports System.Collections.ObjectModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace System.Windows.Forms.DataVisualization.Charting
 

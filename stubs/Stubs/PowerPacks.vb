@@ -1,9 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks, which is not to be had under Mono: only the
 ' members JALDERA calls. Shapes are drawn by their ShapeContainer; PrintForm shows the form's
 ' picture in a preview window of its own, since Mono prints only to an installed printer.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
 
