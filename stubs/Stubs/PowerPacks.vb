@@ -18,22 +18,31 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Property BackColor As Color = Color.White
         Public Property BackStyle As BackStyle = BackStyle.Transparent
 
-        Public MustOverride Sub Draw(ByVal g As Graphics)
+        Public Sub Draw(ByVal g As Graphics)
+            Dim Bounds As New Rectangle(Location, Size)
+            If BackStyle = BackStyle.Opaque Then
+                Using b As New SolidBrush(BackColor)
+                    Fill(g, b, Bounds)
+                End Using
+            End If
+            Using p As New Pen(BorderColor, BorderWidth)
+                Outline(g, p, Bounds)
+            End Using
+        End Sub
+
+        Protected MustOverride Sub Fill(ByVal g As Graphics, ByVal b As Brush, ByVal Bounds As Rectangle)
+        Protected MustOverride Sub Outline(ByVal g As Graphics, ByVal p As Pen, ByVal Bounds As Rectangle)
     End Class
 
     Public Class OvalShape
         Inherits Shape
 
-        Public Overrides Sub Draw(ByVal g As Graphics)
-            Dim r As New Rectangle(Location, Size)
-            If BackStyle = BackStyle.Opaque Then
-                Using b As New SolidBrush(BackColor)
-                    g.FillEllipse(b, r)
-                End Using
-            End If
-            Using p As New Pen(BorderColor, BorderWidth)
-                g.DrawEllipse(p, r)
-            End Using
+        Protected Overrides Sub Fill(ByVal g As Graphics, ByVal b As Brush, ByVal Bounds As Rectangle)
+            g.FillEllipse(b, Bounds)
+        End Sub
+
+        Protected Overrides Sub Outline(ByVal g As Graphics, ByVal p As Pen, ByVal Bounds As Rectangle)
+            g.DrawEllipse(p, Bounds)
         End Sub
     End Class
 
@@ -41,16 +50,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Inherits Shape
         Public Property CornerRadius As Integer
 
-        Public Overrides Sub Draw(ByVal g As Graphics)
-            Dim r As New Rectangle(Location, Size)
-            If BackStyle = BackStyle.Opaque Then
-                Using b As New SolidBrush(BackColor)
-                    g.FillRectangle(b, r)
-                End Using
-            End If
-            Using p As New Pen(BorderColor, BorderWidth)
-                g.DrawRectangle(p, r)
-            End Using
+        Protected Overrides Sub Fill(ByVal g As Graphics, ByVal b As Brush, ByVal Bounds As Rectangle)
+            g.FillRectangle(b, Bounds)
+        End Sub
+
+        Protected Overrides Sub Outline(ByVal g As Graphics, ByVal p As Pen, ByVal Bounds As Rectangle)
+            g.DrawRectangle(p, Bounds)
         End Sub
     End Class
 
