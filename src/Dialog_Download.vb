@@ -48,8 +48,8 @@ Public Class Dialog_Download
 
 
     ''' <summary>
-    ''' Advances the shared step counter and shows it as a percent of 217. For example, 35 steps
-    ''' gives 35 * 100 / 217 = 16.1, stored as 16.
+    ''' Advances the shared step counter and shows it as a percent of the 70 steps of a full
+    ''' write. For example, 35 steps gives 35 * 100 / 70 = 50.
     ''' </summary>
     Sub Increase_Com_Progress(ByRef Progress_Data As Integer)
 
@@ -59,7 +59,7 @@ Public Class Dialog_Download
 
         ' "/" yields a Double here, and assigning it to an Integer rounds it rather than
         ' truncating.
-        Progress_Value = (Progress_Data * 100) / 217
+        Progress_Value = (Progress_Data * 100) / 70
 
         ' This cap keeps the value within the progress bar's 0 to 100 range.
         If Progress_Value > 100 Then Progress_Value = 100
@@ -96,11 +96,13 @@ Public Class Dialog_Download
             ' Any controller type other than &H40 or &H0 aborts before anything is written.
             If Buffer_Control_Type <> &H40 And Buffer_Control_Type <> &H0 Then
                 EN6001.TextBox_Status.Text = "Communication error: Wrong control"
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1
             End If
         Else
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1 'error
         End If
@@ -115,6 +117,7 @@ Public Class Dialog_Download
             EN6001.Updata_Control_Title(Now_Communication_Control_Index)
         Else
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1 'error
         End If
@@ -149,6 +152,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -182,6 +186,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -212,6 +217,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -245,6 +251,7 @@ Public Class Dialog_Download
 
                 If Result <> 0 Then
                     EN6001.TextBox_Status.Text = "Communication error "
+                    Communication_In_Progress = False
                     EN6001.ProgressBar_Com_All_Data.Visible = False
                     Return 1 'error
                 End If
@@ -278,6 +285,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -309,6 +317,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -339,6 +348,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If
@@ -368,6 +378,7 @@ Public Class Dialog_Download
 
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1 'error
             End If

@@ -37,10 +37,10 @@ Public Class Dialog_Upload
         Dim Count As Integer
 
         Progress_Data = Progress_Data + 1
-        ' VB "/" divides as floating point and the Integer assignment rounds, so step 3 gives 300
-        ' / 217 = 1.38, which becomes 1.
-        Count = Progress_Data * 100 / 217
-        ' Clamped so the bar never goes past 100, even if more than 217 steps are counted.
+        ' A full read counts 71 steps. VB "/" divides as floating point and the Integer
+        ' assignment rounds, so step 3 gives 300 / 71 = 4.2, which becomes 4.
+        Count = Progress_Data * 100 / 71
+        ' Clamped so the bar never goes past 100, even if more than 71 steps are counted.
         If Count > 100 Then
             Count = 100
         End If
@@ -79,12 +79,14 @@ Public Class Dialog_Upload
             If Buffer_Control_Type <> 64 Then
                 If Buffer_Control_Type <> 0 Then
                     EN6001.TextBox_Status.Text = "Communication error: Wrong control"
+                    Communication_In_Progress = False
                     EN6001.ProgressBar_Com_All_Data.Visible = False
                     Return 1
                 End If
             End If
         Else
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -103,6 +105,7 @@ Public Class Dialog_Upload
         Result = Get_Config(Communication_Type, Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -119,6 +122,7 @@ Public Class Dialog_Upload
         Result = Get_Use_Schedule(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -135,6 +139,7 @@ Public Class Dialog_Upload
         Result = Get_Calibration(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -154,6 +159,7 @@ Public Class Dialog_Upload
             Result = Get_Schedule(Schedule_Index, Control_IP)
             If Result <> 0 Then
                 EN6001.TextBox_Status.Text = "Communication error "
+                Communication_In_Progress = False
                 EN6001.ProgressBar_Com_All_Data.Visible = False
                 Return 1
             End If
@@ -173,6 +179,7 @@ Public Class Dialog_Upload
         Result = Get_Counter(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -188,6 +195,7 @@ Public Class Dialog_Upload
         Result = Get_Stepper(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -203,6 +211,7 @@ Public Class Dialog_Upload
         Result = Get_IOMap(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If
@@ -218,6 +227,7 @@ Public Class Dialog_Upload
         Result = Get_Error_Output(Control_IP)
         If Result <> 0 Then
             EN6001.TextBox_Status.Text = "Communication error "
+            Communication_In_Progress = False
             EN6001.ProgressBar_Com_All_Data.Visible = False
             Return 1
         End If

@@ -21,14 +21,15 @@ Module Module_ErrMap
 
         If MF.DataGridView_ER_Map.CurrentCell.ColumnIndex = 1 Then
             ' Grid row r carries error codes 2r and 2r+1. Column 1 edits the even entry and column
-            ' 3 the odd one, so row 5 maps to entries 10 and 11.
-            MF.Combobox_PO_Map.SelectedIndex = Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2))
+            ' 3 the odd one, so row 5 maps to entries 10 and 11. An entry out of the type list
+            ' selects type 0, as the red cell shows.
+            MF.Combobox_PO_Map.SelectedIndex = If(Check_ErrorMap_Invalid(Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2)), 0), 0, Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2)))
             MF.Combobox_PO_Map.Size = Cell_Rect.Size
             MF.Combobox_PO_Map.Top = Cell_Rect.Top
             MF.Combobox_PO_Map.Left = Cell_Rect.Left
             MF.Combobox_PO_Map.Visible = True
         ElseIf MF.DataGridView_ER_Map.CurrentCell.ColumnIndex = 3 Then
-            MF.Combobox_PO_Map.SelectedIndex = Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2) + 1)
+            MF.Combobox_PO_Map.SelectedIndex = If(Check_ErrorMap_Invalid(Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2) + 1), 0), 0, Error_Map_Data(CInt(MF.DataGridView_ER_Map.CurrentCell.RowIndex * 2) + 1))
             MF.Combobox_PO_Map.Size = Cell_Rect.Size
             MF.Combobox_PO_Map.Top = Cell_Rect.Top
             MF.Combobox_PO_Map.Left = Cell_Rect.Left

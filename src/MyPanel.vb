@@ -62,23 +62,25 @@ Public Class MyPanel
                 x4 = .Right - (bWidth \ 2 + 2 * bRadius)
                 y4 = .Bottom - (bWidth \ 2 + 2 * bRadius)
 
+                Dim Border_Pen As New Pen(bColor, bWidth)
                 ' Corners are rounded only when both sides exceed the diameter plus the border
                 ' width. Smaller panels get a plain rectangle.
                 If Cnt > (2 * bRadius) + bWidth And W > (2 * bRadius) + bWidth Then
                     ArcD = 2 * bRadius
-                    e.Graphics.DrawArc(New Pen(bColor, bWidth), x3, y3, ArcD, ArcD, 180, 90)
-                    e.Graphics.DrawArc(New Pen(bColor, bWidth), x4, y3, ArcD, ArcD, 270, 90)
-                    e.Graphics.DrawArc(New Pen(bColor, bWidth), x3, y4, ArcD, ArcD, 90, 90)
-                    e.Graphics.DrawArc(New Pen(bColor, bWidth), x4, y4, ArcD, ArcD, 0, 90)
+                    e.Graphics.DrawArc(Border_Pen, x3, y3, ArcD, ArcD, 180, 90)
+                    e.Graphics.DrawArc(Border_Pen, x4, y3, ArcD, ArcD, 270, 90)
+                    e.Graphics.DrawArc(Border_Pen, x3, y4, ArcD, ArcD, 90, 90)
+                    e.Graphics.DrawArc(Border_Pen, x4, y4, ArcD, ArcD, 0, 90)
                     ' Straight edges start bRadius in from the inset corners, where the arcs end.
-                    e.Graphics.DrawLine(New Pen(bColor, bWidth), X1 + bRadius, Y1, X2 - bRadius + 1, Y1)
-                    e.Graphics.DrawLine(New Pen(bColor, bWidth), X1 + bRadius, Y2, X2 - bRadius + 1, Y2)
-                    e.Graphics.DrawLine(New Pen(bColor, bWidth), X1, Y1 + bRadius, X1, Y2 - bRadius + 1)
-                    e.Graphics.DrawLine(New Pen(bColor, bWidth), X2, Y1 + bRadius, X2, Y2 - bRadius + 1)
+                    e.Graphics.DrawLine(Border_Pen, X1 + bRadius, Y1, X2 - bRadius + 1, Y1)
+                    e.Graphics.DrawLine(Border_Pen, X1 + bRadius, Y2, X2 - bRadius + 1, Y2)
+                    e.Graphics.DrawLine(Border_Pen, X1, Y1 + bRadius, X1, Y2 - bRadius + 1)
+                    e.Graphics.DrawLine(Border_Pen, X2, Y1 + bRadius, X2, Y2 - bRadius + 1)
 
                 Else
-                    e.Graphics.DrawRectangle(New Pen(bColor, bWidth), X1, Y1, W, Cnt)
+                    e.Graphics.DrawRectangle(Border_Pen, X1, Y1, X2 - X1, Y2 - Y1)
                 End If
+                Border_Pen.Dispose()
             End If
         End With
     End Sub

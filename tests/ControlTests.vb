@@ -106,4 +106,23 @@ Public Class ControlTests
         Assert.True(Read(Function() MF.Button_Communication_Fail.Visible And Not MF.Button_Communication_OK.Visible))
     End Sub
 
+    ''' <summary>A read or write that fails while the control is off: once it answers again, its status shows.</summary>
+    <Fact>
+    Public Sub The_status_poll_goes_on_after_a_failed_read_or_write()
+        Dim Second As ControlStandIn.Control_Unit = Served.Value.Controls(1)
+        Choose_Control()
+        Run(Sub() Control_IP(0) = Second.Address)
+        For Each Button In {MF.ToolStripButton_Upload, MF.ToolStripButton_Download}
+            Second.Stop()
+            Dim Running = Begin(Sub() Button.PerformClick())
+            Dim Dialog = Wait_Form(Of Form)(Function(f) f.Name.StartsWith("Dialog_"))
+            Run(Sub() CType(Dialog.Controls.Find("OK_Button", True)(0), Button).PerformClick())
+            Finish(Running)
+            Assert.Equal("Communication error ", Read(Function() MF.TextBox_Status.Text))
+            Second.Tables(70)(0) += 1
+            Second.Start(Second.Address)
+            Wait_Until(Function() MF.TextBox_Part_Counter_Count_Done.Text = Second.Tables(70)(0).ToString)
+        Next
+    End Sub
+
 End Class

@@ -166,6 +166,15 @@ Public Class PageTests
 
     <Fact>
     Public Sub Error_map_picks_land_in_the_entries_of_their_row()
+        ' An entry out of the type list, as a file may hold, shows the first type in red.
+        Run(Sub()
+                Error_Map_Data(10) = 5
+                Load_Error_Output_Page(MF)
+                MF.TabControl1.SelectedTab = MF.TabPage_Error_Map
+                MF.DataGridView_ER_Map.CurrentCell = MF.DataGridView_ER_Map(1, 5)
+            End Sub)
+        Assert.Equal(0, Read(Function() MF.Combobox_PO_Map.SelectedIndex))
+        Assert.Equal(5, Read(Function() Error_Map_Data(10)))
         For Each Column In {1, 3}
             Run(Sub()
                     MF.TabControl1.SelectedTab = MF.TabPage_Error_Map

@@ -9,6 +9,12 @@ Public Class StartTests
         Assert.Equal(24, Read(Function() Form.DataGridView_ER_Map.Rows.Count))
         Assert.Equal(0D, Read(Function() Form.NumericUpDown_Schedule_Number.Value))
         Assert.Equal(CDec(Schedule_data(0, 21)), Read(Function() Form.NumericUpDown_Impulse.Value))
+        ' A panel too small for its rounded corners draws its border inside itself.
+        Dim Panel As New MyPanel With {.Size = New Size(16, 16), .BorderWidth = 2, .BorderCornerRadius = 10, .BorderColor = Color.Red}
+        Using Picture As New Bitmap(16, 16), Drawing As Graphics = Graphics.FromImage(Picture)
+            Panel.MyPanel_Paint(Panel, New PaintEventArgs(Drawing, Panel.ClientRectangle))
+            Assert.Equal(Color.Red.ToArgb(), Picture.GetPixel(14, 8).ToArgb())
+        End Using
     End Sub
 
     <Fact>
