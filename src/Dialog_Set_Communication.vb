@@ -43,6 +43,9 @@ Public Class Dialog_Set_Communication
         Send_Data(3) = &HF6                                     'Request select devices
         Dim i As Integer
         Try
+            ' The count is reset before the send, so a failed send or an early exit leaves no
+            ' card of an earlier search counted.
+            Temp_Control_Found = 0
             ' Only the first 4 bytes of Send_Data are sent.
             Send_Client.Send(Send_Data, 4, RemoteIpEndPoint)    'Send request command
             Query_Delay = 10
@@ -65,9 +68,6 @@ Public Class Dialog_Set_Communication
             If Not Equals(Progress_Bar1, Nothing) Then
                 ProgressBar_Communication.Visible = False
             End If
-            ' The count is reset only after the wait; an early exit leaves the caller's previous
-            ' count unchanged.
-            Temp_Control_Found = 0
             ' Replies are read only after the wait, so anything arriving later is not collected.
             If Send_Client.Available > 0 Then
                 Do While Send_Client.Available > 0
@@ -77,9 +77,8 @@ Public Class Dialog_Set_Communication
                     End If
                     Receive_Data = Send_Client.Receive(ReceiveEndPoint)
                     ' Bytes 4 and 5 are read as a little-endian 16-bit value, e.g. byte 4 = &H40
-                    ' and byte 5 = 0 gives &H40. A reply too short for this or for bytes 24-29
-                    ' throws; the Catch ends the search, and the cards counted so far are kept.
-                    If Receive_Data(4) + Receive_Data(5) * 256 = &H40S Then
+                    ' and byte 5 = 0 gives &H40. A reply too short for bytes 24-29 is skipped.
+                    If Receive_Data.Length >= 30 AndAlso Receive_Data(4) + Receive_Data(5) * 256 = &H40S Then
                         'Found DRADEVIA
                         For i = 0 To 5
                             Temp_MAC_Found(Temp_Control_Found, i) = Receive_Data(24 + i)

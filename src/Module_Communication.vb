@@ -569,10 +569,10 @@ Module Module_Communication
 
         ' Returns 0 when a reply was read, and 1 on timeout, exit request or any exception.
         ' Read_Length is set only on success.
+        'Vars
+        Dim tcpClient As New System.Net.Sockets.TcpClient()
         Try
 
-            'Vars
-            Dim tcpClient As New System.Net.Sockets.TcpClient()
             ' 502 is the standard Modbus TCP port. BeginConnect returns at once, and the wait
             ' below keeps the form responsive.
             Dim AsyncWaitHandle As IAsyncResult = tcpClient.BeginConnect(server, 502, Nothing, Nothing)
@@ -600,7 +600,7 @@ Module Module_Communication
             End If
 
             ' IsCompleted is also true for a refused connect. GetStream then throws and the Catch
-            ' returns 1.
+            ' closes the client and returns 1.
             Dim NetWorkStream As Net.Sockets.NetworkStream = tcpClient.GetStream
             ' Read throws IOException after 1100 ms without data, which the Catch turns into 1.
             NetWorkStream.ReadTimeout = 1100
@@ -618,6 +618,7 @@ Module Module_Communication
             tcpClient.Close()
             Return 0
         Catch ex As Exception
+            tcpClient.Close()
             Return 1
         End Try
 
@@ -853,6 +854,7 @@ Module Module_Communication
         Total_Byte = 100
         ' ProgressBar throws ArgumentOutOfRangeException when Value exceeds Maximum.
         If New_Progress > Total_Byte Then New_Progress = Total_Byte
+        Progress_Data = New_Progress
         EN6001.ProgressBar_Com_All_Data.Value = New_Progress
     End Sub
     Public Function Read_Control_Description() As Integer

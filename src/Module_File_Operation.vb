@@ -44,12 +44,15 @@ Module Module_File_Operation
         fs = New FileStream(File_Name, FileMode.Open, FileAccess.Read)
         br = New BinaryReader(fs)
         Dim j As Integer
-        For j = 0 To Main_File_Description_Offset
-            message += br.ReadInt32.ToString + ", "
-        Next
-        MessageBox.Show(message)
-        br.Close()
-        fs.Close()
+        Try
+            For j = 0 To Main_File_Description_Offset
+                message += br.ReadInt32.ToString + ", "
+            Next
+            MessageBox.Show(message)
+        Finally
+            br.Close()
+            fs.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Stores the value big-endian, high byte first, and moves the offset past the word. Example:
