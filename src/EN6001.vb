@@ -158,7 +158,7 @@ Partial Public Class EN6001
         TextBox_Description.Text = Now_Control_Description
     End Sub
 
-    Private Sub Load_Field(ByVal Field As Object, ByVal Value As Integer, ByVal Check As Func(Of Integer, Integer, Boolean), ByVal Limits() As Integer, ByVal Position As Integer, ByVal Scale As Integer)
+    Friend Sub Load_Field(ByVal Field As Object, ByVal Value As Integer, ByVal Check As Func(Of Integer, Integer, Boolean), ByVal Limits() As Integer, ByVal Position As Integer, ByVal Scale As Integer)
         Dim Invalid As Boolean = Check(Value, Position)
         Dim Shown As Integer = If(Invalid, Limits(Position * 2 + 1), Value)
         If TypeOf Field Is ComboBox Then
@@ -594,7 +594,7 @@ Partial Public Class EN6001
             NumericUpDown_Max_Current.ValueChanged, NumericUpDown_AC_Line_Scale.ValueChanged, NumericUpDown_Turns_Ratio.ValueChanged
         If Not Editing() Then Exit Sub
         Dim Position As Integer = Array.IndexOf(Calibration_Fields, sender)
-        Save_Calibration_NumericUpDown(sender, Calibration_Data(Position), Position, If(Position = 2, 100, 1))
+        Save_Field(sender, Calibration_Data(Position), AddressOf Check_Calibration_Invalid, Position, If(Position = 2, 100, 1))
     End Sub
 
     ' ------------------------------------------------------------------ counter, stepper, IO map, error map

@@ -156,33 +156,14 @@ Module Module_Config
     End Sub
 
     ''' <summary>
-    ''' Calibration fields are stored times Scale, so the AC line scale 1.05 is stored as 105.
+    ''' Calibration fields are stored times their scale, so the AC line scale 1.05 is stored as 105.
     ''' </summary>
-    Public Sub Load_Calibration_NumericUpDown(ByRef Interface_Object As Object, ByVal Input_Data As Integer, ByVal Data_Position As Integer, Optional ByVal Scale As Integer = 1)
-        If Check_Calibration_Invalid(Input_Data, Data_Position) = False Then
-            Interface_Object.Value = Input_Data / Scale
-            Interface_Object.ForeColor = Color.Black
-        Else
-            Interface_Object.Value = Cal_Max_Min((Data_Position * 2) + 1) / Scale
-            Interface_Object.ForeColor = Color.Red
-        End If
-    End Sub
-
-    Public Sub Save_Calibration_NumericUpDown(ByRef Interface_Object As Object, ByRef Input_Data As Integer, ByVal Data_Position As Integer, Optional ByVal Scale As Integer = 1)
-        If Check_Calibration_Invalid(Interface_Object.Value * Scale, Data_Position) = False Then
-            Input_Data = Interface_Object.Value * Scale
-            Interface_Object.ForeColor = Color.Black
-        Else
-            Interface_Object.ForeColor = Color.Red
-        End If
-    End Sub
-
     Public Sub Load_Calibration_Page(ByRef MF As EN6001)
         Page_Loading = True
-        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Coil_Sensitivity, Calibration_Data(0), 0)
-        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Max_Current, Calibration_Data(1), 1)
-        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_AC_Line_Scale, Calibration_Data(2), 2, 100)
-        Call Load_Calibration_NumericUpDown(MF.NumericUpDown_Turns_Ratio, Calibration_Data(3), 3)
+        MF.Load_Field(MF.NumericUpDown_Coil_Sensitivity, Calibration_Data(0), AddressOf Check_Calibration_Invalid, Cal_Max_Min, 0, 1)
+        MF.Load_Field(MF.NumericUpDown_Max_Current, Calibration_Data(1), AddressOf Check_Calibration_Invalid, Cal_Max_Min, 1, 1)
+        MF.Load_Field(MF.NumericUpDown_AC_Line_Scale, Calibration_Data(2), AddressOf Check_Calibration_Invalid, Cal_Max_Min, 2, 100)
+        MF.Load_Field(MF.NumericUpDown_Turns_Ratio, Calibration_Data(3), AddressOf Check_Calibration_Invalid, Cal_Max_Min, 3, 1)
         Page_Loading = False
     End Sub
 
