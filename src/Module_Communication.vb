@@ -236,19 +236,19 @@ Module Module_Communication
                 Fill_PDU_Buffer(Modbus_Write, 7, PDU_Length, &H2B)
                 Fill_PDU_Buffer(Modbus_Write, 7, PDU_Length, &H80)
                 Fill_PDU_Buffer(Modbus_Write, 7, PDU_Length, Command_Code)
-                Dim DELETE_THIS(100) As Char
-                DELETE_THIS = Now_Control_Description
-                Dim Description_Length As Integer = DELETE_THIS.Length
+                Dim Description_Chars(100) As Char
+                Description_Chars = Now_Control_Description
+                Dim Description_Length As Integer = Description_Chars.Length
                 ' Descriptions shorter than 20 characters are padded with spaces so indices 0 to
                 ' 19 exist, and longer ones are cut to 20. An empty description gets 21 spaces.
                 If Description_Length < 20 Then
                     For Add_Index As Integer = Description_Length To 20
-                        DELETE_THIS = New String(DELETE_THIS) & " "
+                        Description_Chars = New String(Description_Chars) & " "
                     Next
                 End If
                 For Array_Index = 0 To 19
                     ' A character above code 255 makes CByte throw OverflowException.
-                    Fill_PDU_Buffer(Modbus_Write, 7, PDU_Length, CByte(AscW(DELETE_THIS(Array_Index))))
+                    Fill_PDU_Buffer(Modbus_Write, 7, PDU_Length, CByte(AscW(Description_Chars(Array_Index))))
                 Next
                 ' Here Schedule_Number is the control index. The local copy is updated while the
                 ' frame is built, before anything is sent or answered.

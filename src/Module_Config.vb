@@ -103,7 +103,7 @@ Module Module_Config
     ''' for the valve setup, both on load and after each edit.
     ''' </summary>
     Public Sub Enable_Config_Fields(ByRef MF As EN6001)
-        Dim Temp As Integer
+        Dim Air_Over_Oil_Mode As Integer
 
         ' This follows the stored AVC mode, not the combo box, so an out-of-range value still
         ' decides here.
@@ -133,14 +133,14 @@ Module Module_Config
         End If
 
         ' Modes 2 and 3 are treated alike, and only they enable the retract and block delay times.
-        Temp = ((Config_Data(15) \ 8) And &H3)
-        If Temp = 0 Then
+        Air_Over_Oil_Mode = ((Config_Data(15) \ 8) And &H3)
+        If Air_Over_Oil_Mode = 0 Then
             MF.NumericUpDown_Air_Oil_Retract_Open_Time.Enabled = False
             MF.NumericUpDown_Air_Oil_Retract_Close_Time.Enabled = False
             MF.Label_Squeeze_Delay.Text = "Squeeze delay"
             MF.Label_Squeeze.Text = "Squeeze"
             MF.NumericUpDown_Block_Delay_Time.Enabled = False
-        ElseIf Temp = 1 Then
+        ElseIf Air_Over_Oil_Mode = 1 Then
             MF.NumericUpDown_Air_Oil_Retract_Open_Time.Enabled = False
             MF.NumericUpDown_Air_Oil_Retract_Close_Time.Enabled = False
             MF.Label_Squeeze_Delay.Text = "Advance"

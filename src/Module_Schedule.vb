@@ -109,7 +109,7 @@ Module Module_Schedule
 	End Sub
 	
 	Public Sub Load_Schedule_Page(ByRef MF As EN6001, ByVal Schedule_Number As Short)
-		Dim Temp_Index_1 As Integer
+		Dim Air_Over_Oil_Mode As Integer
 		Page_Loading = True
 		
 		' Each call passes the same number as the schedule column and as the limit position, so
@@ -192,14 +192,14 @@ Module Module_Schedule
 		
 		' Bits 3 and 4 of Config_Data(15) select the valve setup, so a value of &H18 gives 3.
 		' Setups 2 and 3 take the same branch below.
-		Temp_Index_1 = (Config_Data(15) \ 8) And 3
-		If Temp_Index_1 = 0 Then
+		Air_Over_Oil_Mode = (Config_Data(15) \ 8) And 3
+		If Air_Over_Oil_Mode = 0 Then
 			MF.NumericUpDown_Air_Oil_Retract_Open_Time.Enabled = False
 			MF.NumericUpDown_Air_Oil_Retract_Close_Time.Enabled = False
 			MF.Label_Squeeze_Delay.Text = "Squeeze delay"
 			MF.Label_Squeeze.Text = "Squeeze"
 			MF.NumericUpDown_Block_Delay_Time.Enabled = False
-		ElseIf Temp_Index_1 = 1 Then
+		ElseIf Air_Over_Oil_Mode = 1 Then
 			MF.NumericUpDown_Air_Oil_Retract_Open_Time.Enabled = False
 			MF.NumericUpDown_Air_Oil_Retract_Close_Time.Enabled = False
 			MF.Label_Squeeze_Delay.Text = "Advance"
