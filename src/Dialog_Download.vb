@@ -237,9 +237,7 @@ Public Class Dialog_Download
             Next
 
             If (Data_Change Or Upload_All_Fail) And Data_Owner <> 0 Or Flag_Download_All_Data Or Data_Owner = 0 Or Previous_Control_IP <> Current_Control_IP Then
-                Dim Text As String = "Write Schedule "
-                Text = Text & X.ToString
-                EN6001.TextBox_Status.Text = Text
+                EN6001.TextBox_Status.Text = "Write Schedule " & X.ToString
 
                 If Flag_Cancel_Communication = True Then
                     Communication_In_Progress = False

@@ -32,7 +32,6 @@ Public Class Dialog_Set_Communication
         ' open throws, so every path closes the client before leaving.
         Dim Send_Client As New UdpClient(30719)
         Dim Send_Data(150) As Byte
-        Dim Response(150) As Byte
         Dim Receive_Data(150) As Byte
         Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Parse(My.Settings.Discovery_Address), 30718)
         Dim ReceiveEndPoint As New IPEndPoint(IPAddress.Any, 30718)
@@ -101,7 +100,6 @@ Public Class Dialog_Set_Communication
         'Find the specific card -> Set_New_IP
         Dim Send_Client As New UdpClient(30719)
         Dim Send_Data(150) As Byte
-        Dim Response(150) As Byte
         Dim Receive_Data(150) As Byte
         Dim RemoteIpEndPoint As New IPEndPoint(IPAddress.Parse(My.Settings.Discovery_Address), 30718)
         Dim ReceiveEndPoint As New IPEndPoint(IPAddress.Any, 30718)
@@ -172,12 +170,6 @@ Public Class Dialog_Set_Communication
     End Sub
 
     Private Sub DataGridView_Set_Communication_CurrentCellCahnged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView_Set_Communication.CurrentCellChanged
-        Dim current_cell_string As String
-        Dim temp_string As String
-        temp_string = DataGridView_Set_Communication.CurrentCellAddress.Y.ToString
-        If DataGridView_Set_Communication.CurrentCellAddress.X <> -1 And DataGridView_Set_Communication.CurrentCellAddress.Y <> -1 Then
-            current_cell_string = DataGridView_Set_Communication(DataGridView_Set_Communication.CurrentCellAddress.X, DataGridView_Set_Communication.CurrentCellAddress.Y).Value
-        End If
         If DataGridView_Set_Communication.CurrentCellAddress.X = 1 Then
             ' The MAC column is never left selected.
             DataGridView_Set_Communication(DataGridView_Set_Communication.CurrentCellAddress.X, DataGridView_Set_Communication.CurrentCellAddress.Y).Selected = False

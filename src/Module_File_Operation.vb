@@ -70,9 +70,7 @@ Module Module_File_Operation
     ''' the offset unchanged, so callers pass absolute offsets.
     ''' </summary>
     Private Function Read_Buffer_Word(ByRef Buffer() As Byte, ByRef Byte_Offset As Integer) As Integer
-        Dim Read_Data As Integer
-        Read_Data = Buffer(Byte_Offset) * 256 + Buffer(Byte_Offset + 1)
-        Return Read_Data
+        Return Buffer(Byte_Offset) * 256 + Buffer(Byte_Offset + 1)
     End Function
 
 

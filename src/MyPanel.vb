@@ -42,11 +42,11 @@ Public Class MyPanel
     End Property
 
     Public Overridable Sub MyPanel_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim X1, Y1, X2, Y2, W, Cnt, ArcD As Int32
+        Dim X1, Y1, X2, Y2, W, H, ArcD As Int32
         With Me.ClientRectangle
             W = .Width
-            Cnt = .Height
-            If Cnt > bWidth And W > bWidth And bRadius >= 0 Then
+            H = .Height
+            If H > bWidth And W > bWidth And bRadius >= 0 Then
                 ' Insets by half the pen width because the pen is centred on the path. A width of
                 ' 6 gives an inset of 3.
                 X1 = .Left + bWidth \ 2
@@ -54,9 +54,7 @@ Public Class MyPanel
                 X2 = .Right - bWidth \ 2
                 Y2 = .Bottom - bWidth \ 2
 
-                Dim x3, y3, x4, y4 As Integer
-                x3 = .Left + bWidth \ 2
-                y3 = .Top + bWidth \ 2
+                Dim x4, y4 As Integer
                 ' Places the right and bottom arc boxes so they end at the inset edge. Right 100,
                 ' width 6 and radius 10 give 77, a box spanning 77 to 97.
                 x4 = .Right - (bWidth \ 2 + 2 * bRadius)
@@ -65,11 +63,11 @@ Public Class MyPanel
                 Dim Border_Pen As New Pen(bColor, bWidth)
                 ' Corners are rounded only when both sides exceed the diameter plus the border
                 ' width. Smaller panels get a plain rectangle.
-                If Cnt > (2 * bRadius) + bWidth And W > (2 * bRadius) + bWidth Then
+                If H > (2 * bRadius) + bWidth And W > (2 * bRadius) + bWidth Then
                     ArcD = 2 * bRadius
-                    e.Graphics.DrawArc(Border_Pen, x3, y3, ArcD, ArcD, 180, 90)
-                    e.Graphics.DrawArc(Border_Pen, x4, y3, ArcD, ArcD, 270, 90)
-                    e.Graphics.DrawArc(Border_Pen, x3, y4, ArcD, ArcD, 90, 90)
+                    e.Graphics.DrawArc(Border_Pen, X1, Y1, ArcD, ArcD, 180, 90)
+                    e.Graphics.DrawArc(Border_Pen, x4, Y1, ArcD, ArcD, 270, 90)
+                    e.Graphics.DrawArc(Border_Pen, X1, y4, ArcD, ArcD, 90, 90)
                     e.Graphics.DrawArc(Border_Pen, x4, y4, ArcD, ArcD, 0, 90)
                     ' Straight edges start bRadius in from the inset corners, where the arcs end.
                     e.Graphics.DrawLine(Border_Pen, X1 + bRadius, Y1, X2 - bRadius + 1, Y1)
