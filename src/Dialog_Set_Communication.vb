@@ -178,7 +178,6 @@ Public Class Dialog_Set_Communication
 
     '-----  Private - Enable IP address change - Check if a new IP address is entered and recorded on 'Change_IP_Enable' flag
     Private Sub CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView_Set_Communication.CellValueChanged
-        Dim input_code As String
         Dim string_input_character() As Char
         Dim ip_address_1 As IPAddress = Nothing
         Dim ip_address_2 As IPAddress = Nothing
