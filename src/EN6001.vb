@@ -115,12 +115,13 @@ Partial Public Class EN6001
 
     ' ------------------------------------------------------------------ data and pages
 
-    ''' <summary>The data of a new file: each entry at its limits' minimum, or at the designer's value where its field has one.</summary>
+    ''' <summary>The data of a new file: each entry at its limits' minimum, or at the designer's value where its field has one (the current offset's stored 50 is an offset of 0).</summary>
     Private Sub New_Data()
         For Row As Integer = 0 To 99
             For Position As Integer = 0 To 47
                 Schedule_data(Row, Position) = Sch_Max_Min(Position * 2 + 1)
             Next
+            Schedule_data(Row, 28) = 50
         Next
         For Position As Integer = 0 To 31
             Config_Data(Position) = Cfg_Max_Min(Position * 2 + 1)

@@ -62,6 +62,9 @@ Public Class FileTests
             End Sub)
         Assert.Equal(199D, Read(Function() MF.NumericUpDown_Contactor_Off_Delay.Value))
         Assert.Equal(199, Read(Function() Config_Data(12)))
+        Assert.Equal(50, Read(Function() Schedule_data(0, 28)))
+        Assert.Equal(0D, Read(Function() MF.NumericUpDown_Current_Offset.Value))
+        Assert.Equal(Color.Black, Read(Function() MF.NumericUpDown_Current_Offset.ForeColor))
     End Sub
 
     <Fact>
